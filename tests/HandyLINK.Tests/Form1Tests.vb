@@ -1,15 +1,11 @@
 ''' <summary>
-''' The SP window's jobs, through the real Form1: each test raises a control's own event (its
-''' protected On... method), so the Handles clauses in Form1.vb are what runs.
+''' The SP window's jobs, through the real Form1: each test raises a control's own event
+''' (ControlEvents.Raise), so the Handles clauses in Form1.vb are what runs.
 ''' </summary>
 Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly form As New Form1()
-
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
