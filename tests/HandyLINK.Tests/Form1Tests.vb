@@ -46,4 +46,19 @@ Public Class Form1Tests
         Assert.Contains(form.Label4.Text, New String() {before, after})
     End Sub
 
+    <Fact>
+    Public Sub FixedLinksOpenTheirAddress()
+        Assert.Equal("http://www.flash-theater.example/huruhata24.htm", Opened(Sub() Raise(form.LinkLabel8, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel8.Links(0)))))
+        Assert.Equal("http://www.flash-theater.example/cyomenikkiiriguchi1.htm", Opened(Sub() Raise(form.PictureBox12, "OnClick", EventArgs.Empty)))
+    End Sub
+
+    <Fact>
+    Public Sub UrlBoxOpensHttpAndTheTextAsTyped()
+        form.Show() ' a button clicks only while it can be selected
+        form.TextBox1.Text = "www.example.test/a.htm"
+        Assert.Equal("http://www.example.test/a.htm", Opened(AddressOf form.Button1.PerformClick))
+        form.TextBox1.Text = ""
+        Assert.Equal("http://", Opened(AddressOf form.Button1.PerformClick))
+    End Sub
+
 End Class

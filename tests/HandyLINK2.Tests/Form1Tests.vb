@@ -46,4 +46,18 @@ Public Class Form1Tests
         Assert.Contains(form.Label4.Text, New String() {before, after})
     End Sub
 
+    <Fact>
+    Public Sub FixedLinkOpensItsAddress()
+        Assert.Equal("http://ame.x0.com", Opened(Sub() Raise(form.LinkLabel25, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel25.Links(0)))))
+    End Sub
+
+    <Fact>
+    Public Sub UrlBoxOpensHttpAndTheTextAsTyped()
+        form.Show() ' a button clicks only while it can be selected
+        form.TextBox1.Text = "www.example.test/a.htm"
+        Assert.Equal("http://www.example.test/a.htm", Opened(AddressOf form.Button1.PerformClick))
+        form.TextBox1.Text = ""
+        Assert.Equal("http://", Opened(AddressOf form.Button1.PerformClick))
+    End Sub
+
 End Class
