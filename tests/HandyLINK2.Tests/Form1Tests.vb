@@ -1,15 +1,9 @@
 ''' <summary>
-''' The 2.00 window's jobs, through the real Form1: each test raises a control's own event
+''' The 2.00 window's own jobs (start, hover hints, fixed links) through the real Form1; the
+''' jobs both windows do alike are in SharedJobs.vb. Each test raises a control's own event
 ''' (ControlEvents.Raise), so the Handles clauses in Form1.2.vb are what runs.
 ''' </summary>
-Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly form As New Form1()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+Partial Public Class Form1Tests
 
     <Fact>
     Public Sub StartBuildsTheWindowWithItsPicturesIconAndTitle()
@@ -31,33 +25,8 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ClockTickWritesTwoSpacesAndTheTime()
-        Dim before As String = "  " & Date.Now.ToString("HH:mm:ss")
-        Raise(form.Timer1, "OnTick", EventArgs.Empty)
-        Dim after As String = "  " & Date.Now.ToString("HH:mm:ss")
-        Assert.Contains(form.Label6.Text, New String() {before, after})
-    End Sub
-
-    <Fact>
-    Public Sub HoverOnTheClockShowsTheDate()
-        Dim before As String = "日付　" & Date.Today.ToString("MM-dd-yyyy")
-        Raise(form.Label6, "OnMouseEnter", EventArgs.Empty)
-        Dim after As String = "日付　" & Date.Today.ToString("MM-dd-yyyy")
-        Assert.Contains(form.Label4.Text, New String() {before, after})
-    End Sub
-
-    <Fact>
     Public Sub FixedLinkOpensItsAddress()
         Assert.Equal("http://ame.x0.com", Opened(Sub() Raise(form.LinkLabel25, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel25.Links(0)))))
-    End Sub
-
-    <Fact>
-    Public Sub UrlBoxOpensHttpAndTheTextAsTyped()
-        form.Show() ' a button clicks only while it can be selected
-        form.TextBox1.Text = "www.example.test/a.htm"
-        Assert.Equal("http://www.example.test/a.htm", Opened(AddressOf form.Button1.PerformClick))
-        form.TextBox1.Text = ""
-        Assert.Equal("http://", Opened(AddressOf form.Button1.PerformClick))
     End Sub
 
 End Class
