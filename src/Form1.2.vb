@@ -178,9 +178,12 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The text is used as typed, with no trimming or checking.
+        ' The text is used as typed, with no trimming. http:// goes before it unless it already
+        ' begins with a scheme, and an empty box opens nothing.
         Dim str As String = TextBox1.Text
-        System.Diagnostics.Process.Start("http://" & str & "")
+        If str = "" Then Exit Sub
+        If Not System.Text.RegularExpressions.Regex.IsMatch(str, "^[A-Za-z][A-Za-z0-9+.-]*://") Then str = "http://" & str & ""
+        System.Diagnostics.Process.Start(str)
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click

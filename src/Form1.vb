@@ -199,10 +199,12 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        ' Text is read once per click and passed on as typed. No trimming or validation happens,
-        ' so spaces or a second scheme reach the launch unchanged.
+        ' Text is read once per click and passed on as typed, with no trimming. http:// goes before
+        ' it unless it already begins with a scheme, and an empty box opens nothing.
         Dim str As String = Me.TextBox1.Text
-        System.Diagnostics.Process.Start("http://" + str + "")
+        If str = "" Then Exit Sub
+        If Not System.Text.RegularExpressions.Regex.IsMatch(str, "^[A-Za-z][A-Za-z0-9+.-]*://") Then str = "http://" + str + ""
+        System.Diagnostics.Process.Start(str)
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -29,12 +29,12 @@ Partial Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub UrlBoxOpensHttpAndTheTextAsTyped()
+    Public Sub UrlBoxOpensHttpAndTheTextAsTypedAndNothingWhenEmpty()
         form.Show() ' a button clicks only while it can be selected
         form.TextBox1.Text = "www.example.test/a.htm"
         Assert.Equal("http://www.example.test/a.htm", Opened(AddressOf form.Button1.PerformClick))
         form.TextBox1.Text = ""
-        Assert.Equal("http://", Opened(AddressOf form.Button1.PerformClick))
+        Assert.Equal("", Opened(AddressOf form.Button1.PerformClick))
     End Sub
 
 End Class
