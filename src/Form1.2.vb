@@ -182,7 +182,7 @@ Public Class Form1
         ' begins with a scheme, and an empty box opens nothing.
         Dim str As String = TextBox1.Text
         If str = "" Then Exit Sub
-        If Not System.Text.RegularExpressions.Regex.IsMatch(str, "^[A-Za-z][A-Za-z0-9+.-]*://") Then str = "http://" & str & ""
+        If Not System.Text.RegularExpressions.Regex.IsMatch(str, "^[A-Za-z][A-Za-z0-9+.-]*://") Then str = "http://" & str
         System.Diagnostics.Process.Start(str)
     End Sub
 

@@ -203,7 +203,7 @@ Public Class Form1
         ' it unless it already begins with a scheme, and an empty box opens nothing.
         Dim str As String = Me.TextBox1.Text
         If str = "" Then Exit Sub
-        If Not System.Text.RegularExpressions.Regex.IsMatch(str, "^[A-Za-z][A-Za-z0-9+.-]*://") Then str = "http://" + str + ""
+        If Not System.Text.RegularExpressions.Regex.IsMatch(str, "^[A-Za-z][A-Za-z0-9+.-]*://") Then str = "http://" + str
         System.Diagnostics.Process.Start(str)
     End Sub
 
